@@ -7,11 +7,11 @@ Public Class EmailTests
     ' The Maildir of the SMTP server on localhost:25 (README): each message is a file in its "new" folder.
     Private ReadOnly doslo As String = Path.Combine(Environment.GetEnvironmentVariable("MAILDIR"), "new")
     Private ReadOnly slozka As String = Path.Combine(Path.GetTempPath(), "email-test")
-    Private ReadOnly zpravy As Integer
+    Private ReadOnly zpravy As String()
 
     Public Sub New()
         Directory.CreateDirectory(slozka)
-        zpravy = Directory.GetFiles(doslo).Length
+        zpravy = Directory.GetFiles(doslo)
         ' What the calling program saves before it starts Email, and what the form kept from the last send.
         For Each hodnota In {"TELO=Dobrý den", "PREDMET=Faktura 7", "ADRESA=pro@example.com", "PRILOHA=",
                              "SMTP=localhost", "Uzivatel=jan", "Heslo=tajne", "OD=od@example.com", "Kopie=kopie@example.com"}
@@ -29,8 +29,7 @@ Public Class EmailTests
 
     Private Function Zprava() As String
         Assert.True(proces.WaitForExit(20000))
-        Assert.Equal(zpravy + 1, Directory.GetFiles(doslo).Length)
-        Return File.ReadAllText(Directory.GetFiles(doslo).OrderBy(Function(f) File.GetLastWriteTime(f)).Last())
+        Return File.ReadAllText(Directory.GetFiles(doslo).Except(zpravy).Single())
     End Function
 
     <Fact>
@@ -98,7 +97,7 @@ Public Class EmailTests
         CekejNa("Chyba")
         Klikni(Hledej("^OK$").Single())
         Assert.True(proces.WaitForExit(20000))
-        Assert.Equal(zpravy, Directory.GetFiles(doslo).Length)
+        Assert.Empty(Directory.GetFiles(doslo).Except(zpravy))
     End Sub
 
     <Fact>
@@ -107,6 +106,6 @@ Public Class EmailTests
         CekejNa(Okno)
         Klikni(Hledej("^STORNO$").Single())
         Assert.True(proces.WaitForExit(20000))
-        Assert.Equal(zpravy, Directory.GetFiles(doslo).Length)
+        Assert.Empty(Directory.GetFiles(doslo).Except(zpravy))
     End Sub
 End Class
