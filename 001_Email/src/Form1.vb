@@ -13,7 +13,7 @@ Public Class Form1
         SaveSetting("Obrotia", "MAIL", "SMTP", txtSMTP.Text)
         SaveSetting("Obrotia", "MAIL", "Uzivatel", txtUzivatel.Text)
 
-        SaveSetting("Obrotia", "MAIL", "Heslo", txtHeslo.Text)
+        SaveSetting("Obrotia", "MAIL", "Heslo", Convert.ToBase64String(ProtectedData.Protect(Encoding.UTF8.GetBytes(txtHeslo.Text), Nothing, DataProtectionScope.CurrentUser)))
         SaveSetting("Obrotia", "MAIL", "OD", txtOD.Text)
         SaveSetting("Obrotia", "MAIL", "Kopie", txtKopie.Text)
 
@@ -69,6 +69,8 @@ chyby:
         txtSMTP.Text = GetSetting("Obrotia", "MAIL", "SMTP", "")
         txtUzivatel.Text = GetSetting("Obrotia", "MAIL", "Uzivatel", "")
         txtHeslo.Text = GetSetting("Obrotia", "MAIL", "Heslo", "")
+        ' A password saved before it was encrypted can't be decrypted; On Error Resume Next then keeps it as read.
+        txtHeslo.Text = Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(txtHeslo.Text), Nothing, DataProtectionScope.CurrentUser))
         txtOD.Text = GetSetting("Obrotia", "MAIL", "OD", "")
         txtPRO.Text = adresa
 
