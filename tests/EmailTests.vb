@@ -14,7 +14,7 @@ Public Class EmailTests
         zpravy = Directory.GetFiles(doslo)
         ' What the calling program saves before it starts Email, and what the form kept from the last send.
         For Each hodnota In {"TELO=Dobrý den", "PREDMET=Faktura 7", "ADRESA=pro@example.com", "PRILOHA=",
-                             "SMTP=localhost", "Uzivatel=jan", "Heslo=tajne", "OD=od@example.com", "Kopie=kopie@example.com"}
+                             "SMTP=localhost", "Uzivatel=", "Heslo=", "OD=od@example.com", "Kopie=kopie@example.com"}
             SaveSetting("Obrotia", "MAIL", hodnota.Split("="c)(0), hodnota.Split("="c)(1))
         Next
     End Sub
@@ -35,6 +35,9 @@ Public Class EmailTests
     <Fact>
     Public Sub E1_OpensPrefilledFromSettings()
         Priloha("zprava.pdf", 2600000)
+        ' A user name and a password as saved before the form encrypted it.
+        SaveSetting("Obrotia", "MAIL", "Uzivatel", "jan")
+        SaveSetting("Obrotia", "MAIL", "Heslo", "tajne")
         Spust(Program)
         CekejNa(Okno)
         Assert.Contains(slozka, Nazvy())
@@ -98,6 +101,29 @@ Public Class EmailTests
         Klikni(Hledej("^OK$").Single())
         Assert.True(proces.WaitForExit(20000))
         Assert.Empty(Directory.GetFiles(doslo).Except(zpravy))
+    End Sub
+
+    <Fact>
+    Public Sub E2_PasswordIsSavedEncryptedAndNotSentWithoutTls()
+        SaveSetting("Obrotia", "MAIL", "Uzivatel", "jan")
+        SaveSetting("Obrotia", "MAIL", "Heslo", "tajne")
+        Spust(Program)
+        CekejNa(Okno)
+        Klikni(Hledej("li MAIL$").Single())
+        ' The server on localhost offers no STARTTLS, so a send with credentials stops with Chyba.
+        CekejNa("Chyba")
+        Klikni(Hledej("^OK$").Single())
+        Assert.True(proces.WaitForExit(20000))
+        Assert.Empty(Directory.GetFiles(doslo).Except(zpravy))
+        Assert.DoesNotContain("tajne", GetSetting("Obrotia", "MAIL", "Heslo"))
+
+        ' The next run shows the saved password again; its box is the tenth in tab order, after the recipient's.
+        Spust(Program)
+        CekejNa(Okno)
+        Prikaz("xdotool", "key ctrl+a ctrl+c")
+        Assert.True(Cekej(Function() Schranka() = "pro@example.com"))
+        Prikaz("xdotool", "key Tab Tab Tab Tab Tab Tab Tab Tab Tab ctrl+a ctrl+c")
+        Assert.True(Cekej(Function() Schranka() = "tajne"), "the password box doesn't hold tajne")
     End Sub
 
     <Fact>

@@ -37,6 +37,7 @@ Public Class Form1
 
         pripojeni = New System.Net.NetworkCredential(txtUzivatel.Text, txtHeslo.Text)
         smtpMail.Credentials = pripojeni
+        smtpMail.EnableSsl = Len(txtUzivatel.Text & txtHeslo.Text) > 0
         smtpMail.Send(oMsg)
         End
         Exit Sub
