@@ -26,7 +26,7 @@ Public Class Form1
         If Len(txtKopie.Text) > 6 Then oMsg.CC.Add(txtKopie.Text)
 
         oMsg.Subject = txtPredmet.Text
-        If Len(lblSouborKratky.Text) > 5 Then
+        If Len(lblSouborKratky.Text) > 1 Then
             sSoubor = New Attachment(lblSlozka.Text & Chr(92) & lblSouborKratky.Text)
             oMsg.Attachments.Add(sSoubor)
         End If
