@@ -19,11 +19,11 @@ Public Class Form1
     End Sub
 
     Private Sub cmdNajdi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNajdi.Click
-        Dim br As Integer
-        Dim tmp As String
-        Dim tmp2 As String
-        Dim tmp256 As String, tmp3256 As String
-        Dim tmpMD5 As String, tmp3MD5 As String
+        Dim pozice As Integer
+        Dim sha1Hex As String
+        Dim sha1Text As String
+        Dim sha256Hex As String, sha256Text As String
+        Dim md5Hex As String, md5Text As String
         Try
             lblSoubor.Text = ""
             lblSHA1.Text = ""
@@ -43,45 +43,45 @@ Public Class Form1
             If Len(OpenFileDialog.FileName) < 5 Then Exit Sub
             lblSoubor.Text = OpenFileDialog.FileName
 
-            tmp = SH1CalcFile(OpenFileDialog.FileName)
+            sha1Hex = SH1CalcFile(OpenFileDialog.FileName)
 
-            tmp2 = Mid(tmp, 1, 2)
+            sha1Text = Mid(sha1Hex, 1, 2)
 
-            br = 3
+            pozice = 3
             ' A SHA-1 hex string has 40 characters. Start offsets 3 to 39 cover pairs 2 to 20.
-            While br <= 39
+            While pozice <= 39
                 ' Each pass appends one byte as " xx ", so bytes after the first are separated by
                 ' two spaces and the text ends in a space. For example, "abcdef" becomes "ab cd
                 ' ef ". The copy buttons copy this spaced text as it stands.
-                tmp2 = tmp2 & " " & Mid(tmp, br, 2) & " "
-                br = br + 2
+                sha1Text = sha1Text & " " & Mid(sha1Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            tmp256 = SH256CalcFile(OpenFileDialog.FileName)
+            sha256Hex = SH256CalcFile(OpenFileDialog.FileName)
 
-            tmp3256 = Mid(tmp256, 1, 2)
+            sha256Text = Mid(sha256Hex, 1, 2)
 
-            br = 3
+            pozice = 3
             ' SHA-256 gives 64 hex characters, so the last pair starts at 63.
-            While br <= 63
-                tmp3256 = tmp3256 & " " & Mid(tmp256, br, 2) & " "
-                br = br + 2
+            While pozice <= 63
+                sha256Text = sha256Text & " " & Mid(sha256Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            tmpMD5 = MD5CalcFile(OpenFileDialog.FileName)
+            md5Hex = MD5CalcFile(OpenFileDialog.FileName)
 
-            tmp3MD5 = Mid(tmpMD5, 1, 2)
+            md5Text = Mid(md5Hex, 1, 2)
 
-            br = 3
+            pozice = 3
             ' MD5 gives 32 hex characters, so the last pair starts at 31.
-            While br <= 31
-                tmp3MD5 = tmp3MD5 & " " & Mid(tmpMD5, br, 2) & " "
-                br = br + 2
+            While pozice <= 31
+                md5Text = md5Text & " " & Mid(md5Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            lblSHA1.Text = tmp2
-            lblSHA256.Text = tmp3256
-            lblMD5.Text = tmp3MD5
+            lblSHA1.Text = sha1Text
+            lblSHA256.Text = sha256Text
+            lblMD5.Text = md5Text
 
         Catch
             lblSoubor.Text = ""
@@ -131,11 +131,11 @@ Public Class Form1
     End Function 'ByteArrayToString
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim br As Integer
-        Dim tmp As String
-        Dim tmp2 As String
-        Dim tmp256 As String, tmp3256 As String
-        Dim tmpMD5 As String, tmp3MD5 As String
+        Dim pozice As Integer
+        Dim sha1Hex As String
+        Dim sha1Text As String
+        Dim sha256Hex As String, sha256Text As String
+        Dim md5Hex As String, md5Text As String
         Try
             Dim Soubor$
             Soubor = ""
@@ -148,39 +148,39 @@ Public Class Form1
             End If
             lblSoubor.Text = Soubor
 
-            tmp = SH1CalcFile(Soubor)
+            sha1Hex = SH1CalcFile(Soubor)
 
-            tmp2 = Mid(tmp, 1, 2)
+            sha1Text = Mid(sha1Hex, 1, 2)
 
-            br = 3
-            While br <= 39
-                tmp2 = tmp2 & " " & Mid(tmp, br, 2) & " "
-                br = br + 2
+            pozice = 3
+            While pozice <= 39
+                sha1Text = sha1Text & " " & Mid(sha1Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            tmp256 = SH256CalcFile(Soubor)
+            sha256Hex = SH256CalcFile(Soubor)
 
-            tmp3256 = Mid(tmp256, 1, 2)
+            sha256Text = Mid(sha256Hex, 1, 2)
 
-            br = 3
-            While br <= 63
-                tmp3256 = tmp3256 & " " & Mid(tmp256, br, 2) & " "
-                br = br + 2
+            pozice = 3
+            While pozice <= 63
+                sha256Text = sha256Text & " " & Mid(sha256Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            tmpMD5 = MD5CalcFile(Soubor)
+            md5Hex = MD5CalcFile(Soubor)
 
-            tmp3MD5 = Mid(tmpMD5, 1, 2)
+            md5Text = Mid(md5Hex, 1, 2)
 
-            br = 3
-            While br <= 31
-                tmp3MD5 = tmp3MD5 & " " & Mid(tmpMD5, br, 2) & " "
-                br = br + 2
+            pozice = 3
+            While pozice <= 31
+                md5Text = md5Text & " " & Mid(md5Hex, pozice, 2) & " "
+                pozice = pozice + 2
             End While
 
-            lblSHA1.Text = tmp2
-            lblSHA256.Text = tmp3256
-            lblMD5.Text = tmp3MD5
+            lblSHA1.Text = sha1Text
+            lblSHA256.Text = sha256Text
+            lblMD5.Text = md5Text
         Catch
             lblSoubor.Text = ""
             lblSHA1.Text = ""
