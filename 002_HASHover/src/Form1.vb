@@ -138,7 +138,6 @@ Public Class Form1
         Dim md5Hex As String, md5Text As String
         Try
             Dim Soubor$
-            Soubor = ""
             Soubor = Command()
             ' A leading quote is treated as wrapping the whole argument, so the first and last
             ' characters are dropped.
